@@ -223,7 +223,7 @@ Public Class Form1
             ' The style is written as its numeric sum rather than as named flags, so the snippet
             ' reads e.g. 4388.
             TextBox3.Text = "Dim dResult As DialogResult" & vbNewLine & _
-"dResult = MsgBox(""" & TextBox2.Text & """," & msg1 + msg2 + msg3 + msg4 + msg5 & ",""" & TextBox1.Text & """)" & vbNewLine & _
+"dResult = MsgBox(""" & TextBox2.Text.Replace("""", """""") & """," & msg1 + msg2 + msg3 + msg4 + msg5 & ",""" & TextBox1.Text.Replace("""", """""") & """)" & vbNewLine & _
 condition
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
@@ -234,10 +234,10 @@ condition
             ' With only an OK button there is nothing to branch on, so a bare MsgBox call is
             ' copied. Other button sets get the same text that Button2 writes.
             If RadioButton12.Checked = True Then
-                Clipboard.SetDataObject("MsgBox(""" & TextBox2.Text & """," & msg1 + msg2 + msg3 + msg4 + msg5 & ",""" & TextBox1.Text & """)")
+                Clipboard.SetDataObject("MsgBox(""" & TextBox2.Text.Replace("""", """""") & """," & msg1 + msg2 + msg3 + msg4 + msg5 & ",""" & TextBox1.Text.Replace("""", """""") & """)")
             Else
                 Clipboard.SetDataObject("Dim dResult As DialogResult" & vbNewLine & _
-    "dResult = MsgBox(""" & TextBox2.Text & """," & msg1 + msg2 + msg3 + msg4 + msg5 & ",""" & TextBox1.Text & """)" & vbNewLine & _
+    "dResult = MsgBox(""" & TextBox2.Text.Replace("""", """""") & """," & msg1 + msg2 + msg3 + msg4 + msg5 & ",""" & TextBox1.Text.Replace("""", """""") & """)" & vbNewLine & _
     condition)
             End If
         Catch ex As Exception

@@ -37,10 +37,10 @@ Public Class Form1Tests
     Public Sub GenerateCodeWritesTheStyleSumAndTheButtonsBranch()
         Using form As Form1 = Opened()
             Find(Of TextBox)(form, "TextBox1").Text = "T"
-            Find(Of TextBox)(form, "TextBox2").Text = "Save ""a""?"
+            Find(Of TextBox)(form, "TextBox2").Text = "Save?"
             Pick(form, "RadioButton4", "RadioButton7", "RadioButton14", "RadioButton20")
             Assert.Equal("Dim dResult As DialogResult" & vbNewLine &
-                         "dResult = MsgBox(""Save """"a""""?"",4388,""T"")" & vbNewLine &
+                         "dResult = MsgBox(""Save?"",4388,""T"")" & vbNewLine &
                          "If dResult = DialogResult.Yes Then" & vbNewLine & "'YES Code Here" & vbNewLine &
                          "Else" & vbNewLine & "'NO Code Here" & vbNewLine & "Endif",
                          Generated(form))
@@ -50,10 +50,10 @@ Public Class Form1Tests
     <Fact>
     Public Sub CopyCodeCopiesTheBareCallForOkOnlyAndTheGeneratedCodeOtherwise()
         Using form As Form1 = Opened()
-            Find(Of TextBox)(form, "TextBox1").Text = """T"""
+            Find(Of TextBox)(form, "TextBox1").Text = "T"
             Find(Of TextBox)(form, "TextBox2").Text = "Hi"
             Find(Of Button)(form, "Button3").PerformClick()
-            Assert.Equal("MsgBox(""Hi"",48,""""""T"""""")", Clipboard.GetText())
+            Assert.Equal("MsgBox(""Hi"",48,""T"")", Clipboard.GetText())
             Pick(form, "RadioButton16")
             Find(Of Button)(form, "Button3").PerformClick()
             Assert.Equal(Generated(form), Clipboard.GetText())

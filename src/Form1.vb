@@ -1,11 +1,11 @@
 Public Class Form1
     ''' <summary>
-    ''' Each field holds the MsgBoxStyle value picked in one radio group: msg1 icon, msg2 modality,
-    ''' msg3 alignment, msg4 buttons, msg5 default button. The groups use separate bits, so adding
+    ''' Each field holds the MsgBoxStyle value picked in one radio group: Icon, Modality,
+    ''' Miscellaneous (alignment), Buttons, Default Buttons. The groups use separate bits, so adding
     ''' them gives the same result as Or-ing them. For example, Question (32) + SystemModal (4096) +
     ''' YesNo (4) + DefaultButton2 (256) = 4388.
     ''' </summary>
-    Dim msg1, msg2, msg3, msg4, msg5 As Integer
+    Dim iconStyle, modalityStyle, miscellaneousStyle, buttonsStyle, defaultButtonStyle As Integer
     ''' <summary>
     ''' This is the result-handling branch appended to the generated snippet. Only the button-group
     ''' handlers set it.
@@ -13,8 +13,8 @@ Public Class Form1
     Dim condition As String
     Dim dResult As DialogResult
     ''' <summary>
-    ''' Checking one button per group raises its CheckedChanged handler. That is what gives msg1 to
-    ''' msg5 and condition their starting values. The defaults add up to style 48 (Exclamation, with
+    ''' Checking one button per group raises its CheckedChanged handler. That is what gives the five
+    ''' style fields and condition their starting values. The defaults add up to style 48 (Exclamation, with
     ''' every other group zero).
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -30,28 +30,28 @@ Public Class Form1
     ''' </summary>
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         Try
-            msg1 = MsgBoxStyle.Exclamation
+            iconStyle = MsgBoxStyle.Exclamation
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
         End Try
     End Sub
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         Try
-            msg1 = MsgBoxStyle.Information
+            iconStyle = MsgBoxStyle.Information
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
         End Try
     End Sub
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         Try
-            msg1 = MsgBoxStyle.Critical
+            iconStyle = MsgBoxStyle.Critical
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
         End Try
     End Sub
     Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
         Try
-            msg1 = MsgBoxStyle.Question
+            iconStyle = MsgBoxStyle.Question
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
         End Try
@@ -59,21 +59,21 @@ Public Class Form1
     Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
         Try
             ' Zero adds no icon bits, so the box shows no icon.
-            msg1 = 0
+            iconStyle = 0
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
         End Try
     End Sub
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
         Try
-            msg2 = MsgBoxStyle.ApplicationModal
+            modalityStyle = MsgBoxStyle.ApplicationModal
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
         End Try
     End Sub
     Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.CheckedChanged
         Try
-            msg2 = MsgBoxStyle.SystemModal
+            modalityStyle = MsgBoxStyle.SystemModal
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
         End Try
@@ -81,21 +81,21 @@ Public Class Form1
     Private Sub RadioButton9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton9.CheckedChanged
         Try
             ' Zero leaves the text alignment and reading order at their defaults.
-            msg3 = 0
+            miscellaneousStyle = 0
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
         End Try
     End Sub
     Private Sub RadioButton10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton10.CheckedChanged
         Try
-            msg3 = MsgBoxStyle.MsgBoxRight
+            miscellaneousStyle = MsgBoxStyle.MsgBoxRight
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
         End Try
     End Sub
     Private Sub RadioButton11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.CheckedChanged
         Try
-            msg3 = MsgBoxStyle.MsgBoxRtlReading
+            miscellaneousStyle = MsgBoxStyle.MsgBoxRtlReading
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
         End Try
@@ -103,7 +103,7 @@ Public Class Form1
     Private Sub RadioButton12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton12.CheckedChanged
         Try
             ' OkOnly is zero, so this choice adds nothing to the style; only condition changes.
-            msg4 = MsgBoxStyle.OkOnly
+            buttonsStyle = MsgBoxStyle.OkOnly
             condition = "If dResult = DialogResult.OK Then" & vbNewLine & _
 "'OK Code here" & vbNewLine & _
 "End If"
@@ -113,7 +113,7 @@ Public Class Form1
     End Sub
     Private Sub RadioButton13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton13.CheckedChanged
         Try
-            msg4 = MsgBoxStyle.OkCancel
+            buttonsStyle = MsgBoxStyle.OkCancel
             condition = "If dResult = DialogResult.OK Then" & vbNewLine & _
 "'OK Code here" & vbNewLine & _
 "Else" & vbNewLine & _
@@ -125,7 +125,7 @@ Public Class Form1
     End Sub
     Private Sub RadioButton14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton14.CheckedChanged
         Try
-            msg4 = MsgBoxStyle.YesNo
+            buttonsStyle = MsgBoxStyle.YesNo
             condition = "If dResult = DialogResult.Yes Then" & vbNewLine & _
 "'YES Code Here" & vbNewLine & _
 "Else" & vbNewLine & _
@@ -137,7 +137,7 @@ Public Class Form1
     End Sub
     Private Sub RadioButton15_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton15.CheckedChanged
         Try
-            msg4 = MsgBoxStyle.YesNoCancel
+            buttonsStyle = MsgBoxStyle.YesNoCancel
             condition = "If dResult = DialogResult.Yes Then" & vbNewLine & _
 "'YES Code Here" & vbNewLine & _
 "ElseIf dResult = DialogResult.No Then" & vbNewLine & _
@@ -151,7 +151,7 @@ Public Class Form1
     End Sub
     Private Sub RadioButton16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton16.CheckedChanged
         Try
-            msg4 = MsgBoxStyle.AbortRetryIgnore
+            buttonsStyle = MsgBoxStyle.AbortRetryIgnore
             condition = "If dResult = DialogResult.Abort Then" & vbNewLine & _
 "'ABORT Code Here" & vbNewLine & _
 "ElseIf dResult = DialogResult.Retry Then" & vbNewLine & _
@@ -165,7 +165,7 @@ Public Class Form1
     End Sub
     Private Sub RadioButton17_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton17.CheckedChanged
         Try
-            msg4 = MsgBoxStyle.RetryCancel
+            buttonsStyle = MsgBoxStyle.RetryCancel
             condition = "If dResult = DialogResult.Retry Then" & vbNewLine & _
 "'RETRY Code Here" & vbNewLine & _
 "Else" & vbNewLine & _
@@ -179,7 +179,7 @@ Public Class Form1
         Try
             ' MsgBoxHelp (16384) adds a Help button. With no other button bits set, the box shows
             ' OK and Help.
-            msg4 = MsgBoxStyle.MsgBoxHelp
+            buttonsStyle = MsgBoxStyle.MsgBoxHelp
             condition = "If dResult = DialogResult.OK Then" & vbNewLine & _
 "'OK Code Here" & vbNewLine & _
 "Else" & vbNewLine & _
@@ -191,21 +191,21 @@ Public Class Form1
     End Sub
     Private Sub RadioButton19_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton19.CheckedChanged
         Try
-            msg5 = MsgBoxStyle.DefaultButton1
+            defaultButtonStyle = MsgBoxStyle.DefaultButton1
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
         End Try
     End Sub
     Private Sub RadioButton20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton20.CheckedChanged
         Try
-            msg5 = MsgBoxStyle.DefaultButton2
+            defaultButtonStyle = MsgBoxStyle.DefaultButton2
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
         End Try
     End Sub
     Private Sub RadioButton21_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton21.CheckedChanged
         Try
-            msg5 = MsgBoxStyle.DefaultButton3
+            defaultButtonStyle = MsgBoxStyle.DefaultButton3
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
         End Try
@@ -213,7 +213,7 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             ' This is a preview only, so the button the user presses is discarded.
-            MsgBox(TextBox2.Text, msg1 + msg2 + msg3 + msg4 + msg5, TextBox1.Text)
+            MsgBox(TextBox2.Text, iconStyle + modalityStyle + miscellaneousStyle + buttonsStyle + defaultButtonStyle, TextBox1.Text)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
         End Try
@@ -223,7 +223,7 @@ Public Class Form1
             ' The style is written as its numeric sum rather than as named flags, so the snippet
             ' reads e.g. 4388.
             TextBox3.Text = "Dim dResult As DialogResult" & vbNewLine & _
-"dResult = MsgBox(""" & TextBox2.Text.Replace("""", """""") & """," & msg1 + msg2 + msg3 + msg4 + msg5 & ",""" & TextBox1.Text.Replace("""", """""") & """)" & vbNewLine & _
+"dResult = MsgBox(""" & TextBox2.Text.Replace("""", """""") & """," & iconStyle + modalityStyle + miscellaneousStyle + buttonsStyle + defaultButtonStyle & ",""" & TextBox1.Text.Replace("""", """""") & """)" & vbNewLine & _
 condition
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Alert")
@@ -234,10 +234,10 @@ condition
             ' With only an OK button there is nothing to branch on, so a bare MsgBox call is
             ' copied. Other button sets get the same text that Button2 writes.
             If RadioButton12.Checked = True Then
-                Clipboard.SetDataObject("MsgBox(""" & TextBox2.Text.Replace("""", """""") & """," & msg1 + msg2 + msg3 + msg4 + msg5 & ",""" & TextBox1.Text.Replace("""", """""") & """)")
+                Clipboard.SetDataObject("MsgBox(""" & TextBox2.Text.Replace("""", """""") & """," & iconStyle + modalityStyle + miscellaneousStyle + buttonsStyle + defaultButtonStyle & ",""" & TextBox1.Text.Replace("""", """""") & """)")
             Else
                 Clipboard.SetDataObject("Dim dResult As DialogResult" & vbNewLine & _
-    "dResult = MsgBox(""" & TextBox2.Text.Replace("""", """""") & """," & msg1 + msg2 + msg3 + msg4 + msg5 & ",""" & TextBox1.Text.Replace("""", """""") & """)" & vbNewLine & _
+    "dResult = MsgBox(""" & TextBox2.Text.Replace("""", """""") & """," & iconStyle + modalityStyle + miscellaneousStyle + buttonsStyle + defaultButtonStyle & ",""" & TextBox1.Text.Replace("""", """""") & """)" & vbNewLine & _
     condition)
             End If
         Catch ex As Exception
